@@ -1,0 +1,49 @@
+''' <summary>Job 1: the start and log-in; the key filters and the DAO SQL that the start runs.</summary>
+Public Class BaslangicTests
+
+    <Fact>
+    Public Sub LogIn_AcceptsTheSeededAdministratorAndStaysInDemo()
+        ' LogIn opens the database where ConnectDB looks for it; a database already there is kept aside.
+        Dim yol As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "welvonex", "BRILALIN", "BRILALIN.mde")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
+        Dim yedek As String = yol & ".testbak"
+        If IO.File.Exists(yol) Then IO.File.Move(yol, yedek)
+        Try
+            YeniVeritabani(yol).ToString()
+            BRILALIN.dbT.Close()
+            BRILALIN.ActiveUserID = Nothing
+            Using f As New BRILALIN.LogIn
+                Cagir(f, "LogMeIn_Load", f, EventArgs.Empty)
+                Assert.Equal("Yönetici", f.tUserName.Text)
+                f.tPassword.Text = "mspadmin"
+                Cagir(f, "cEnter_Click", f, EventArgs.Empty)
+            End Using
+            Assert.Equal("1", BRILALIN.ActiveUserID)
+            Assert.Equal("Demo", BRILALIN.WorkingMode)
+            BRILALIN.dbT.Close()
+        Finally
+            IO.File.Delete(yol)
+            If IO.File.Exists(yedek) Then IO.File.Move(yedek, yol)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KeyFilters_LetDigitsControlKeysAndOneCommaThrough()
+        Assert.Equal("7"c, BRILALIN.CheckIfNumeric("7"c))
+        Assert.Equal(ChrW(Keys.Back), BRILALIN.CheckIfNumeric(ChrW(Keys.Back)))
+        Assert.Equal(ChrW(Keys.Enter), BRILALIN.CheckIfNumeric(ChrW(Keys.Enter)))
+        Assert.Equal(ChrW(0), BRILALIN.CheckIfNumeric("a"c))
+        Assert.Equal(ChrW(0), BRILALIN.CheckIfNumeric(","c))
+        Assert.Equal(","c, BRILALIN.CheckIfMoney(","c))
+        Assert.Equal(ChrW(0), BRILALIN.CheckIfMoney("x"c))
+        Assert.Equal(3, BRILALIN.ChechComma("12,5", "1"c))
+        Assert.Equal(0, BRILALIN.ChechComma("125", "1"c))
+    End Sub
+
+    <Fact>
+    Public Sub SQLDeInject_DropsQuotesInPlace()
+        Dim metin As String = "O'Brien ""x"""
+        BRILALIN.SQLDeInject(metin)
+        Assert.Equal("OBrien x", metin)
+    End Sub
+End Class
