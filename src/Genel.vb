@@ -63,10 +63,15 @@ Module Genel
         Return Val(UserID & "") = 1
     End Function
 
-    ''' <summary>Drops the quote characters that would break a SQL literal, writing the text back.</summary>
-    Public Sub SQLDeInject(ByRef Metin As String)
-        Metin = Replace(Replace(Metin & "", "'", ""), """", "")
-    End Sub
+    ''' <summary>
+    ''' The text without the quote characters that would break a SQL literal. The callers pass a box's
+    ''' Text from its TextChanged handler; the parameter is ByVal because writing the text back would
+    ''' raise TextChanged again, and under Mono a box emptied by Clear() raises it for every write, so
+    ''' the handler would call itself until the stack overflows.
+    ''' </summary>
+    Public Function SQLDeInject(ByVal Metin As String) As String
+        Return Replace(Replace(Metin & "", "'", ""), """", "")
+    End Function
 
     ''' <summary>KeyPress filter: digits and control keys pass, any other key becomes ChrW(0).</summary>
     Public Function CheckIfNumeric(ByVal Tus As Char) As Char

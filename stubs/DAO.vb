@@ -20,6 +20,7 @@ Namespace DAO
 
         Shared Sub New()
             SqliteFunction.RegisterFunction(GetType(CDateFunction))
+            SqliteFunction.RegisterFunction(GetType(LikeFunction))
         End Sub
 
         Public Sub New(ByVal path As String)
@@ -308,6 +309,19 @@ Namespace DAO
                 d = Date.Parse(text, CultureInfo.CurrentCulture)
             End If
             Return Jet.ToSqlite(d)
+        End Function
+    End Class
+
+    ' Jet's LIKE ignores case in the current culture, so "ALİ" finds "Ali" in tr-TR; SQLite's own
+    ' LIKE ignores the case of ASCII letters only.
+    <SqliteFunction(Name:="like", Arguments:=2, FuncType:=FunctionType.Scalar)> _
+    Public Class LikeFunction
+        Inherits SqliteFunction
+
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            If args(0) Is Nothing OrElse args(1) Is Nothing OrElse TypeOf args(0) Is DBNull OrElse TypeOf args(1) Is DBNull Then Return DBNull.Value
+            Dim pattern As String = "^" & Regex.Escape(Convert.ToString(args(0), CultureInfo.InvariantCulture).ToUpper(CultureInfo.CurrentCulture)).Replace("%", ".*").Replace("_", ".") & "$"
+            Return If(Regex.IsMatch(Convert.ToString(args(1), CultureInfo.InvariantCulture).ToUpper(CultureInfo.CurrentCulture), pattern, RegexOptions.Singleline), 1L, 0L)
         End Function
     End Class
 

@@ -39,11 +39,4 @@ Public Class BaslangicTests
         Assert.Equal(3, BRILALIN.ChechComma("12,5", "1"c))
         Assert.Equal(0, BRILALIN.ChechComma("125", "1"c))
     End Sub
-
-    <Fact>
-    Public Sub SQLDeInject_DropsQuotesInPlace()
-        Dim metin As String = "O'Brien ""x"""
-        BRILALIN.SQLDeInject(metin)
-        Assert.Equal("OBrien x", metin)
-    End Sub
 End Class

@@ -26,8 +26,10 @@ Public Module Yardimci
         Return m.Invoke(nesne, args)
     End Function
 
-    ''' <summary>Reads a field of the object by name, private ones too.</summary>
+    ''' <summary>Reads a field or a control (a WithEvents property) of the object by name, private ones too.</summary>
     Public Function Alan(ByVal nesne As Object, ByVal ad As String) As Object
+        Dim p As PropertyInfo = nesne.GetType().GetProperty(ad, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        If p IsNot Nothing Then Return p.GetValue(nesne)
         Return nesne.GetType().GetField(ad, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(nesne)
     End Function
 
