@@ -52,6 +52,9 @@ Partial Public Class MMEx
         End Select
     End Sub
     Private Sub MMEx_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Under Mono, disposing a grid clears its selection and raises SelectionChanged; the loading
+        ' flags keep the handlers from reading grids that are going away.
+        MusterilerDataLoading = True : UrunlerDataLoading = True : SatislarDataLoading = True : SHareketlerDataLoading = True
         Me.Dispose()
     End Sub
 

@@ -173,7 +173,7 @@ Partial Public Class MMEx
 
     End Sub
 
-    Private Sub ListSatislar()
+    Private Sub ListSatislar() Handles cKasiyer.SelectedIndexChanged, cSatislarFiltre.Click, optTumu.CheckedChanged, optBugunkuSatislar.CheckedChanged, optBuHaftakiSatislar.CheckedChanged, optBuAykiSatislar.CheckedChanged
 
         ' Runs only after the form has loaded and only while the third tab (index 2) is showing.
         If FormIsLoading Then Exit Sub
@@ -206,8 +206,8 @@ Partial Public Class MMEx
                 SQLString = "SELECT Satislar.SatisID, Satislar.SatisTarihi, Satislar.SatisSaati, Musteriler.AdSoyad, Satislar.AlinanUcret, Satislar.SatisKari " & _
                 "FROM Satislar INNER JOIN Musteriler ON Satislar.Kime = Musteriler.MusteriID WHERE (CDate(Satislar.SatisTarihi) = CDate('" & Now.Date & "')) AND UserID=" & GetUserID(cKasiyer.Text) & " ORDER BY Satislar.SatisID DESC"
             End If
-            dtpIlk.Text = Now.Date
-            dtpSon.Text = Now
+            dtpIlk.Value = Now.Date
+            dtpSon.Value = Now
         End If
 
         ' BETWEEN is inclusive, so this covers eight calendar days; on the 15th it lists the 8th
@@ -220,8 +220,8 @@ Partial Public Class MMEx
                 SQLString = "SELECT Satislar.SatisID, Satislar.SatisTarihi, Satislar.SatisSaati, Musteriler.AdSoyad, Satislar.AlinanUcret, Satislar.SatisKari " & _
          "FROM Satislar INNER JOIN Musteriler ON Satislar.Kime = Musteriler.MusteriID WHERE (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-7) & "') AND CDate('" & Now.Date & "')) AND UserID=" & GetUserID(cKasiyer.Text) & " ORDER BY Satislar.SatisID DESC"
             End If
-            dtpIlk.Text = Now.Date.AddDays(-7)
-            dtpSon.Text = Now
+            dtpIlk.Value = Now.Date.AddDays(-7)
+            dtpSon.Value = Now
         End If
 
         ' Subtracting Day - 1 days lands on the first of the month: on the 15th, 14 days back
@@ -234,8 +234,8 @@ Partial Public Class MMEx
                 SQLString = "SELECT Satislar.SatisID, Satislar.SatisTarihi, Satislar.SatisSaati, Musteriler.AdSoyad, Satislar.AlinanUcret, Satislar.SatisKari " & _
          "FROM Satislar INNER JOIN Musteriler ON Satislar.Kime = Musteriler.MusteriID WHERE (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(0 - (Now.Date.Day - 1)) & "') AND CDate('" & Now.Date & "')) AND UserID=" & GetUserID(cKasiyer.Text) & " ORDER BY Satislar.SatisID DESC"
             End If
-            dtpIlk.Text = Now.Date.AddDays(0 - (Now.Date.Day - 1))
-            dtpSon.Text = Now
+            dtpIlk.Value = Now.Date.AddDays(0 - (Now.Date.Day - 1))
+            dtpSon.Value = Now
         End If
 
         ' Unlike the preset options, the custom range joins date and time, so the picker times

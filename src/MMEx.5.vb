@@ -65,7 +65,7 @@ Partial Public Class MMEx
 
 #Region "İstatistikler"
 
-    Private Sub ListUrunIstatistikleri()
+    Private Sub ListUrunIstatistikleri() Handles cUIKasiyer.SelectedIndexChanged, cUISatislarFiltre.Click, optUITumu.CheckedChanged, optUIBugunku.CheckedChanged, optUIBuHaftaki.CheckedChanged, optUIBuAyki.CheckedChanged
         If FormIsLoading = True Then Exit Sub
         If TabEx.SelectedIndex <> 4 Then Exit Sub
 
