@@ -92,7 +92,10 @@ Public Class MMReport
         Do Until rs.EOF
             Dim satir As DataRow = Tablo.NewRow()
             For Each sutun As DataColumn In Tablo.Columns
-                satir(sutun) = rs.Fields(sutun.ColumnName).Value
+                Dim deger As Object = rs.Fields(sutun.ColumnName).Value
+                ' A text column keeps what its report shows: SatisSaati holds HH:mm of HH:mm:ss.
+                If sutun.MaxLength > 0 AndAlso TypeOf deger Is String Then deger = Strings.Left(deger, sutun.MaxLength)
+                satir(sutun) = deger
             Next
             Tablo.Rows.Add(satir)
             rs.MoveNext()
