@@ -1,0 +1,95 @@
+''' <summary>Jobs 15 to 18: licensing, general settings, backup and the about box.</summary>
+Public Class YardimTests
+    Implements IDisposable
+
+    Public Sub New()
+        YeniVeritabani()
+        BRILALIN.dbT.Execute("INSERT INTO Musteriler (AdSoyad, Telefon, Adres) VALUES ('Ali Veli', '1', 'Ankara'), ('Ayşe Kaya', '2', 'İzmir')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        BRILALIN.My.MySettings.Default.Reload()
+        BRILALIN.My.MyProject.Forms.GeneralSettings = Nothing
+        BRILALIN.dbT.Close()
+    End Sub
+
+    <Fact>
+    Public Sub License_ActivationKeyFromTheNameAndAPastedKeyButNoKeyPasses()
+        Using f As New BRILALIN.License
+            f.tAdSoyad.Text = "Ali"
+            Cagir(f, "tAdSoyad_LostFocus", f.tAdSoyad, EventArgs.Empty)
+            Dim md5 As String = BRILALIN.Md5x(BRILALIN.sGetXPKey() & "Ali")
+            Assert.Equal(md5.Substring(0, 2) & "A" & md5.Substring(3, 13), f.tActivationKey.Text)
+            Clipboard.SetText("ABCD-EFGH-IJKL-MNOP")
+            f.k1.Text = "ABCD"
+            Assert.Equal({"ABCD", "EFGH", "IJKL", "MNOP"}, {f.k1.Text, f.k2.Text, f.k3.Text, f.k4.Text})
+        End Using
+        Assert.False(BRILALIN.ValidateKey("ABCDEFGHIJKLMNOP"))
+        BRILALIN.My.Settings.Key = "ABCDEFGHIJKLMNOP"
+        BRILALIN.CheckLicense()
+        Assert.Equal("Demo", BRILALIN.WorkingMode)
+    End Sub
+
+    <Fact>
+    Public Sub GeneralSettings_ChooseSaveAndClearTheDefaultCustomer()
+        BRILALIN.Gonderen = 4
+        Dim l As New BRILALIN.ListMusteriler
+        Cagir(l, "MusterilerList_Load", l, EventArgs.Empty)
+        Alan(l, "tAdSoyad").Text = "AYŞE"
+        Cagir(l, "tAdSoyad_KeyPress", l, New KeyPressEventArgs(ChrW(13)))
+        Dim g As BRILALIN.GeneralSettings = BRILALIN.My.MyProject.Forms.GeneralSettings
+        Assert.Equal("2", g.lHiddenCID.Text)
+        Cagir(g, "btnOk_Click", g, EventArgs.Empty)
+        Assert.Equal("2", BRILALIN.My.Settings.DefaultCustomer)
+        Dim g2 As New BRILALIN.GeneralSettings
+        Cagir(g2, "GeneralSettings_Load", g2, EventArgs.Empty)
+        Assert.Equal("Ayşe Kaya", g2.tS1.Text)
+        Cagir(g2, "btnNone_Click", g2, EventArgs.Empty)
+        Cagir(g2, "btnOk_Click", g2, EventArgs.Empty)
+        Assert.Equal("", BRILALIN.My.Settings.DefaultCustomer)
+    End Sub
+
+    <Fact>
+    Public Sub Backup_ZipHoldsTheProgramAndTheDatabase()
+        ' The backup archives the database where ConnectDB opens it; a database already there is kept aside.
+        Dim yol As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "welvonex", "BRILALIN", "BRILALIN.mde")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
+        Dim yedek As String = yol & ".testbak"
+        If IO.File.Exists(yol) Then IO.File.Move(yol, yedek)
+        Dim klasor As String = IO.Path.Combine(IO.Path.GetTempPath(), "brilalin-yedek-" & Guid.NewGuid().ToString("N"))
+        Try
+            BRILALIN.dbT.Close()
+            YeniVeritabani(yol)
+            Using b As New BRILALIN.Backup
+                Cagir(b, "Backup_Load", b, EventArgs.Empty)
+                Alan(b, "tBackupDir").Text = klasor
+                Cagir(b, "bw_DoWork", b, New ComponentModel.DoWorkEventArgs(Nothing))
+                Assert.True(b.success)
+                Cagir(b, "Backup_FormClosing", b, New FormClosingEventArgs(CloseReason.UserClosing, False))
+            End Using
+            Assert.Equal("Yönetici", Deger("SELECT Ad FROM Users WHERE ID=1"))
+            Dim zip As String = IO.Directory.GetFiles(klasor, "yedek-*.zip").Single()
+            Assert.Matches("yedek-\d{4}-\d\d-\d\d-\d{6}\.zip$", zip)
+            Using z As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(zip)
+                Dim adlar As String() = z.EntryFileNames.ToArray()
+                Assert.Contains(IO.Path.GetFileName(Application.ExecutablePath), adlar)
+                Assert.Contains("ProgramData/BRILALIN.mde", adlar)
+            End Using
+        Finally
+            BRILALIN.dbT.Close()
+            IO.File.Delete(yol)
+            If IO.File.Exists(yedek) Then IO.File.Move(yedek, yol)
+            If IO.Directory.Exists(klasor) Then IO.Directory.Delete(klasor, True)
+            YeniVeritabani()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub About_ShowsTheNameAndVersion()
+        Using f As New BRILALIN.About
+            Cagir(f, "AboutBRILALIN_Load", f, EventArgs.Empty)
+            Assert.Equal("Özgün Adı: Market Satış Programı", f.lPName.Text)
+            Assert.StartsWith("Sürümü: 1.0.0", f.lVer.Text)
+        End Using
+    End Sub
+End Class
