@@ -58,8 +58,9 @@ Public Class Backup
         My.Settings.AutoBackup = cbAutoBackup.Checked
         My.Settings.Save()
 
-        Me.Dispose()
+        ' Closing first raises FormClosing, which opens the database again.
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub DoBackup()

@@ -60,13 +60,14 @@ Public Class YardimTests
         Try
             BRILALIN.dbT.Close()
             YeniVeritabani(yol)
-            Using b As New BRILALIN.Backup
-                Cagir(b, "Backup_Load", b, EventArgs.Empty)
-                Alan(b, "tBackupDir").Text = klasor
-                Cagir(b, "bw_DoWork", b, New ComponentModel.DoWorkEventArgs(Nothing))
-                Assert.True(b.success)
-                Cagir(b, "Backup_FormClosing", b, New FormClosingEventArgs(CloseReason.UserClosing, False))
-            End Using
+            Dim b As New BRILALIN.Backup
+            b.Show()
+            Alan(b, "tBackupDir").Text = klasor
+            Cagir(b, "bw_DoWork", b, New ComponentModel.DoWorkEventArgs(Nothing))
+            Assert.True(b.success)
+            ' Saving closes the dialog, and closing opens the database again.
+            Cagir(b, "btnSave_Click", b, EventArgs.Empty)
+            Assert.Equal(klasor, BRILALIN.My.Settings.BackupDir)
             Assert.Equal("Yönetici", Deger("SELECT Ad FROM Users WHERE ID=1"))
             Dim zip As String = IO.Directory.GetFiles(klasor, "yedek-*.zip").Single()
             Assert.Matches("yedek-\d{4}-\d\d-\d\d-\d{6}\.zip$", zip)
@@ -76,6 +77,8 @@ Public Class YardimTests
                 Assert.Contains("ProgramData/BRILALIN.mde", adlar)
             End Using
         Finally
+            BRILALIN.My.Settings.BackupDir = ""
+            BRILALIN.My.Settings.Save()
             BRILALIN.dbT.Close()
             IO.File.Delete(yol)
             If IO.File.Exists(yedek) Then IO.File.Move(yedek, yol)
