@@ -100,6 +100,11 @@ Public Class SepetTests
         Cagir(main, "cUrunCikart_Click", main, EventArgs.Empty)
         Assert.Equal(1, Sepet().Items.Count)
         Assert.Equal("87,5", main.tGenelToplam(0).Text)
+        Sepet().Items(0).Selected = True
+        Cagir(main, "cUrunCikart_Click", main, EventArgs.Empty)
+        Cagir(main, "cSatisIptal_Click", main, EventArgs.Empty)
+        Assert.Empty(Sepet().Items)
+        Assert.Equal("0", main.tGenelToplam(0).Text)
         Cagir(main, "SonrakiSekmeMenu_Click", main, EventArgs.Empty)
         Assert.Equal(1, main.TabC.SelectedIndex)
         main.TabC.SelectedIndex = 3
