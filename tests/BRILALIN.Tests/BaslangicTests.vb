@@ -3,28 +3,19 @@ Public Class BaslangicTests
 
     <Fact>
     Public Sub LogIn_AcceptsTheSeededAdministratorAndStaysInDemo()
-        ' LogIn opens the database where ConnectDB looks for it; a database already there is kept aside.
-        Dim yol As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "welvonex", "BRILALIN", "BRILALIN.mde")
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
-        Dim yedek As String = yol & ".testbak"
-        If IO.File.Exists(yol) Then IO.File.Move(yol, yedek)
-        Try
-            YeniVeritabani(yol).ToString()
-            BRILALIN.dbT.Close()
-            BRILALIN.ActiveUserID = Nothing
-            Using f As New BRILALIN.LogIn
-                Cagir(f, "LogMeIn_Load", f, EventArgs.Empty)
-                Assert.Equal("Yönetici", f.tUserName.Text)
-                f.tPassword.Text = "mspadmin"
-                Cagir(f, "cEnter_Click", f, EventArgs.Empty)
-            End Using
-            Assert.Equal("1", BRILALIN.ActiveUserID)
-            Assert.Equal("Demo", BRILALIN.WorkingMode)
-            BRILALIN.dbT.Close()
-        Finally
-            IO.File.Delete(yol)
-            If IO.File.Exists(yedek) Then IO.File.Move(yedek, yol)
-        End Try
+        GercekYoldaCalistir(
+            Sub()
+                BRILALIN.dbT.Close()
+                BRILALIN.ActiveUserID = Nothing
+                Using f As New BRILALIN.LogIn
+                    Cagir(f, "LogMeIn_Load", f, EventArgs.Empty)
+                    Assert.Equal("Yönetici", f.tUserName.Text)
+                    f.tPassword.Text = "mspadmin"
+                    Cagir(f, "cEnter_Click", f, EventArgs.Empty)
+                End Using
+                Assert.Equal("1", BRILALIN.ActiveUserID)
+                Assert.Equal("Demo", BRILALIN.WorkingMode)
+            End Sub)
     End Sub
 
     <Fact>

@@ -51,24 +51,21 @@ Public Class YardimTests
 
     <Fact>
     Public Sub Backup_ZipHoldsTheProgramAndTheDatabase()
-        ' The backup archives the database where ConnectDB opens it; a database already there is kept aside.
-        Dim yol As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "welvonex", "BRILALIN", "BRILALIN.mde")
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
-        Dim yedek As String = yol & ".testbak"
-        If IO.File.Exists(yol) Then IO.File.Move(yol, yedek)
         Dim klasor As String = IO.Path.Combine(IO.Path.GetTempPath(), "brilalin-yedek-" & Guid.NewGuid().ToString("N"))
+        BRILALIN.dbT.Close()
         Try
-            BRILALIN.dbT.Close()
-            YeniVeritabani(yol)
-            Dim b As New BRILALIN.Backup
-            b.Show()
-            Alan(b, "tBackupDir").Text = klasor
-            Cagir(b, "bw_DoWork", b, New ComponentModel.DoWorkEventArgs(Nothing))
-            Assert.True(b.success)
-            ' Saving closes the dialog, and closing opens the database again.
-            Cagir(b, "btnSave_Click", b, EventArgs.Empty)
-            Assert.Equal(klasor, BRILALIN.My.Settings.BackupDir)
-            Assert.Equal("Yönetici", Deger("SELECT Ad FROM Users WHERE ID=1"))
+            GercekYoldaCalistir(
+                Sub()
+                    Dim b As New BRILALIN.Backup
+                    b.Show()
+                    Alan(b, "tBackupDir").Text = klasor
+                    Cagir(b, "bw_DoWork", b, New ComponentModel.DoWorkEventArgs(Nothing))
+                    Assert.True(b.success)
+                    ' Saving closes the dialog, and closing opens the database again.
+                    Cagir(b, "btnSave_Click", b, EventArgs.Empty)
+                    Assert.Equal(klasor, BRILALIN.My.Settings.BackupDir)
+                    Assert.Equal("Yönetici", Deger("SELECT Ad FROM Users WHERE ID=1"))
+                End Sub)
             Dim zip As String = IO.Directory.GetFiles(klasor, "yedek-*.zip").Single()
             Assert.Matches("yedek-\d{4}-\d\d-\d\d-\d{6}\.zip$", zip)
             Using z As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(zip)
@@ -79,9 +76,6 @@ Public Class YardimTests
         Finally
             BRILALIN.My.Settings.BackupDir = ""
             BRILALIN.My.Settings.Save()
-            BRILALIN.dbT.Close()
-            IO.File.Delete(yol)
-            If IO.File.Exists(yedek) Then IO.File.Move(yedek, yol)
             If IO.Directory.Exists(klasor) Then IO.Directory.Delete(klasor, True)
             YeniVeritabani()
         End Try

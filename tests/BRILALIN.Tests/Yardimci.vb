@@ -20,6 +20,25 @@ Public Module Yardimci
         Return yol
     End Function
 
+    ''' <summary>
+    ''' Runs the body on a fresh database at the path where ConnectDB opens it (LogIn and Backup use
+    ''' that path), keeping aside a database already there and putting it back afterwards.
+    ''' </summary>
+    Public Sub GercekYoldaCalistir(ByVal govde As Action)
+        Dim yol As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "welvonex", "BRILALIN", "BRILALIN.mde")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(yol))
+        Dim yedek As String = yol & ".testbak"
+        If IO.File.Exists(yol) Then IO.File.Move(yol, yedek)
+        Try
+            YeniVeritabani(yol)
+            govde()
+        Finally
+            BRILALIN.dbT.Close()
+            IO.File.Delete(yol)
+            If IO.File.Exists(yedek) Then IO.File.Move(yedek, yol)
+        End Try
+    End Sub
+
     ''' <summary>Calls a method of the object by name, private ones too.</summary>
     Public Function Cagir(ByVal nesne As Object, ByVal ad As String, ByVal ParamArray args() As Object) As Object
         Dim m As MethodInfo = nesne.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).First(Function(x) x.Name = ad AndAlso x.GetParameters().Length = args.Length)
