@@ -198,7 +198,7 @@ Namespace DAO
                 If Not adding Then
                     cmd.Parameters.AddWithValue("@__rowid", rowIds(position))
                     For Each c As String In cols
-                        rows(position)(names.FindIndex(Function(n) String.Equals(n, c, StringComparison.OrdinalIgnoreCase))) = pending(c)
+                        rows(position)(IndexOf(c)) = pending(c)
                     Next
                 End If
                 cmd.ExecuteNonQuery()
