@@ -86,7 +86,7 @@ Public Class YardimTests
         Using f As New BRILALIN.About
             Cagir(f, "AboutBRILALIN_Load", f, EventArgs.Empty)
             Assert.Equal("Özgün Adı: Market Satış Programı", f.lPName.Text)
-            Assert.StartsWith("Sürümü: 1.0.0", f.lVer.Text)
+            Assert.Equal("Sürümü: 1.0.0", f.lVer.Text)
         End Using
     End Sub
 End Class
