@@ -5,7 +5,7 @@ Imports DAO
 ''' MMMain.AddNewProductToList. Load fills the category combo and calls Listx. Every change to the
 ''' search text or the category calls Listx again, and Listx rebuilds the whole list. Enter in the
 ''' search box picks the top row, and Enter or a double-click in the list picks the focused row. All
-''' of these go through lUrunler_DoubleClick, which closes the form when it finishes.
+''' of these go through lUrunler_DoubleClick, which closes the form once a quantity is given.
 ''' </summary>
 Public Class ListUrunler
 
@@ -49,7 +49,8 @@ Public Class ListUrunler
         ' An empty box equals Nothing in VB string comparison, so with no category this shows the
         ' 25 barcodes with the largest summed UrunMiktar in SatUrunler.
         If tArama.Text = Nothing AndAlso (comKategoriler.SelectedIndex = 0 OrElse comKategoriler.SelectedIndex = -1) Then
-            rs = dbT.OpenRecordset("SELECT * FROM Urunler WHERE UrunBarkod IN (SELECT TOP 25 SatUrunler.UrunBarkod FROM(SatUrunler)GROUP BY SatUrunler.UrunBarkod ORDER BY Sum(SatUrunler.UrunMiktar) DESC)")
+            SQL = "SELECT * FROM Urunler WHERE UrunBarkod IN (SELECT TOP 25 SatUrunler.UrunBarkod FROM(SatUrunler)GROUP BY SatUrunler.UrunBarkod ORDER BY Sum(SatUrunler.UrunMiktar) DESC)"
+            rs = dbT.OpenRecordset(SQL)
         Else
             Select Case comKategoriler.Text
                 Case Nothing
@@ -89,9 +90,11 @@ Public Class ListUrunler
 
         Do Until Tamam = True
             ' Only the first four characters reach Val, which caps the quantity at 9999. Val reads
-            ' leading digits, so "12a" gives 12, while empty input or Cancel gives 0 and asks
-            ' again.
-            Count = Val(Mid(InputBox("Kaç ürün eklenecek", , "1"), 1, 4))
+            ' leading digits, so "12a" gives 12 and "0" asks again, while Cancel or empty input
+            ' ends the pick and leaves the list open.
+            Dim Girdi As String = InputBox("Kaç ürün eklenecek", , "1")
+            If Girdi = "" Then Exit Sub
+            Count = Val(Mid(Girdi, 1, 4))
             If Count > 0 Then
                 Tamam = True
             Else

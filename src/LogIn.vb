@@ -48,6 +48,7 @@ Public Class LogIn
     End Sub
 
     Private Sub cEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cEnter.Click
+        If tUserName.SelectedIndex = -1 Then Exit Sub
         If Md5x(tPassword.Text) = UMD5(tUserName.SelectedIndex) Then
             ActiveUserID = CStr(UID(tUserName.SelectedIndex))
             CheckLicense()

@@ -195,10 +195,11 @@ Partial Public Class MMEx
         RxMusteri.Fields("Adres").Value = tAdres.Text
         ' Update writes the new or edited row; 1 asks for a regular, immediate update.
         RxMusteri.Update(1, False)
-        ' Resetting and relisting come before the message, since ListMusteriler writes its own
-        ' count into tInfo and would otherwise overwrite it.
-        ClearBoxesMusteriler()
+        ' Relisting and resetting come before the message, since ListMusteriler writes its own
+        ' count into tInfo and would otherwise overwrite it. The reset comes last, because relisting
+        ' selects the first row and would leave EditMusID on that customer.
         ListMusteriler()
+        ClearBoxesMusteriler()
 
         ' Update does not move the recordset, so EOF still shows which path ran: false when an
         ' existing customer was opened and edited, true when the recordset was empty and a row was
@@ -231,8 +232,8 @@ Partial Public Class MMEx
                 ' The recordset opens on the selected customer's row, which Delete then removes.
                 RxMusteri = dbT.OpenRecordset("SELECT * FROM Musteriler WHERE MusteriID=" & EditMusID & "")
                 RxMusteri.Delete()
-                ClearBoxesMusteriler()
                 ListMusteriler()
+                ClearBoxesMusteriler()
             End If
         End If
     End Sub

@@ -112,9 +112,9 @@ Partial Public Class MMEx
         If MsgBox("Ürünü stoktan silmek istediğinizden emin misiniz", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
             ' The recordset is positioned on the first row matching the barcode, and Delete
-            ' removes that row.
+            ' removes that row; a barcode with no product row leaves nothing to delete.
             Dim rsDeleter As DAO.Recordset = dbT.OpenRecordset("SELECT UrunBarkod FROM Urunler WHERE UrunBarkod ='" & Replace(tBarkod.Text, "'", "''") & "'")
-            rsDeleter.Delete()
+            If rsDeleter.EOF = False Then rsDeleter.Delete()
 
             ClearBoxesUrunler()
             ListUrunler()
@@ -276,6 +276,7 @@ Partial Public Class MMEx
         If rsSatislar.EOF Then
             tInfoSatislar.Text = "Bilgi .: Kritere uygun kayıt bulunamadı."
             tGenelToplam.Text = "Liste Toplamı .: 0"
+            tKarToplam.Text = "Toplam Kâr .: 0"
         Else
             Dim i As Integer = 0
             ' ListTotal sums AlinanUcret and ListKDV sums SatisKari, which is shown as total

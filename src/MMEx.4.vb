@@ -23,11 +23,14 @@ Partial Public Class MMEx
                     ' Finds the product by barcode; single quotes are doubled so a barcode that
                     ' contains one still forms a valid string literal.
                     Dim rst2 As Recordset = dbT.OpenRecordset("SELECT UrunSayi FROM Urunler WHERE UrunBarkod='" & Replace(Convert.ToString(rst1.Fields("UrunBarkod").Value), "'", "''") & "'")
-                    rst2.Edit()
-                    ' Adds the sold amount back, e.g. stock 7 with a line of 3 becomes 10; a sale
-                    ' with two lines of the same barcode adds both amounts.
-                    rst2.Fields("UrunSayi").Value += rst1.Fields("UrunMiktar").Value
-                    rst2.Update()
+                    ' A line whose product no longer exists has no stock to return to.
+                    If rst2.EOF = False Then
+                        rst2.Edit()
+                        ' Adds the sold amount back, e.g. stock 7 with a line of 3 becomes 10; a
+                        ' sale with two lines of the same barcode adds both amounts.
+                        rst2.Fields("UrunSayi").Value += rst1.Fields("UrunMiktar").Value
+                        rst2.Update()
+                    End If
                     rst1.MoveNext()
                 Loop
                 ' Line rows go before the sale row so no SatUrunler row is left pointing at a
@@ -105,8 +108,8 @@ Partial Public Class MMEx
             End If
             ' The pickers are set to the preset range only so they show it; they stay disabled in
             ' preset modes.
-            dtpSHilk.Text = Now.Date
-            dtpSHson.Text = Now.Date
+            dtpSHilk.Value = Now.Date
+            dtpSHson.Value = Now.Date
         End If
         If optSHBuHaftaki.Checked = True Then
             If cSHKasiyer.SelectedIndex = 0 Then
@@ -116,25 +119,25 @@ Partial Public Class MMEx
             Else
                 SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (Satislar.UserID=" & GetUserID(cSHKasiyer.Text) & " AND CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-7) & "') AND CDate('" & Now.Date & "')) ORDER BY Satislar.SatisTarihi DESC"
             End If
-            dtpSHilk.Text = (Now.Date.AddDays(-7))
-            dtpSHson.Text = Now.Date
+            dtpSHilk.Value = (Now.Date.AddDays(-7))
+            dtpSHson.Value = Now.Date
         End If
         If optSHBuAyki.Checked = True Then
             If cSHKasiyer.SelectedIndex = 0 Then
                 ' AddDays(-Day + 1) gives the first of the month: on the 15th it is -15 + 1 = -14
                 ' days, landing on the 1st.
-                SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-(Now.Date.Day) + 1) & "') AND CDate('" & Now.Date & "')) ORDER BY Satislar.SatisTarihi DESC"
+                SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd HAVING (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-(Now.Date.Day) + 1) & "') AND CDate('" & Now.Date & "')) ORDER BY Satislar.SatisTarihi DESC"
             Else
                 SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (Satislar.UserID=" & GetUserID(cSHKasiyer.Text) & " AND CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-(Now.Date.Day) + 1) & "') AND CDate('" & Now.Date & "')) ORDER BY Satislar.SatisTarihi DESC"
             End If
-            dtpSHilk.Text = Now.Date.AddDays(-(Now.Date.Day) + 1)
-            dtpSHson.Text = Now.Date
+            dtpSHilk.Value = Now.Date.AddDays(-(Now.Date.Day) + 1)
+            dtpSHson.Value = Now.Date
         End If
         ' Custom mode reads the pickers' Text directly into the query, and dNet marks that the
         ' pickers and filter button must be usable.
         If optSHKendimBelirleyecegim.Checked = True Then
             dNet = True
-            SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & dtpSHilk.Text & "') AND CDate('" & dtpSHson.Text & "')) ORDER BY Satislar.SatisTarihi DESC"
+            SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd HAVING (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & dtpSHilk.Text & "') AND CDate('" & dtpSHson.Text & "')) ORDER BY Satislar.SatisTarihi DESC"
             If cSHKasiyer.SelectedIndex <> 0 Then
                 SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (Satislar.UserID=" & GetUserID(cSHKasiyer.Text) & " AND CDate(Satislar.SatisTarihi) BETWEEN CDate('" & dtpSHilk.Text & "') AND CDate('" & dtpSHson.Text & "')) ORDER BY Satislar.SatisTarihi DESC"
             End If

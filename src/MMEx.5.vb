@@ -95,8 +95,8 @@ Partial Public Class MMEx
             Else
                 sqlString = "SELECT Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS UrunMiktar, Sum(SatUrunler.UrunMiktar*SatUrunler.BirimFiyat) AS ToplamFiyat, SatUrunler.GelisFiyati FROM Urunler INNER JOIN SatUrunler ON Urunler.UrunBarkod = SatUrunler.UrunBarkod WHERE SatUrunler.SatisID IN (SELECT SatisID FROM Satislar WHERE CDate(SatisTarihi) = CDate('" & Now.Date & "') AND UserID=" & GetUserID(cUIKasiyer.Text) & ") GROUP BY Urunler.UrunBarkod, Urunler.UrunAd, SatUrunler.GelisFiyati"
             End If
-            dtpUIilk.Text = Now.Date
-            dtpUIson.Text = Now.Date
+            dtpUIilk.Value = Now.Date
+            dtpUIson.Value = Now.Date
         End If
 
         If optUIBuHaftaki.Checked = True Then
@@ -106,8 +106,8 @@ Partial Public Class MMEx
                 sqlString = "SELECT Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS UrunMiktar, Sum(SatUrunler.UrunMiktar*SatUrunler.BirimFiyat) AS ToplamFiyat, SatUrunler.GelisFiyati FROM Urunler INNER JOIN SatUrunler ON Urunler.UrunBarkod = SatUrunler.UrunBarkod WHERE SatUrunler.SatisID IN (SELECT SatisID FROM Satislar WHERE (CDate(SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-7) & "') AND CDate('" & Now.Date & "')) AND UserID=" & GetUserID(cUIKasiyer.Text) & ") GROUP BY Urunler.UrunBarkod, Urunler.UrunAd, SatUrunler.GelisFiyati"
             End If
 
-            dtpUIilk.Text = Now.Date.AddDays(-7)
-            dtpUIson.Text = Now.Date
+            dtpUIilk.Value = Now.Date.AddDays(-7)
+            dtpUIson.Value = Now.Date
         End If
 
         If optUIBuAyki.Checked = True Then
@@ -117,8 +117,8 @@ Partial Public Class MMEx
                 sqlString = "SELECT Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS UrunMiktar, Sum(SatUrunler.UrunMiktar*SatUrunler.BirimFiyat) AS ToplamFiyat, SatUrunler.GelisFiyati FROM Urunler INNER JOIN SatUrunler ON Urunler.UrunBarkod = SatUrunler.UrunBarkod WHERE SatUrunler.SatisID IN (SELECT SatisID FROM Satislar WHERE (CDate(SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-(Now.Date.Day - 1)) & "') AND CDate('" & Now.Date & "')) AND UserID=" & GetUserID(cUIKasiyer.Text) & ") GROUP BY Urunler.UrunBarkod, Urunler.UrunAd, SatUrunler.GelisFiyati"
             End If
 
-            dtpUIilk.Text = Now.Date.AddDays(-(Now.Date.Day - 1))
-            dtpUIson.Text = Now.Date
+            dtpUIilk.Value = Now.Date.AddDays(-(Now.Date.Day - 1))
+            dtpUIson.Value = Now.Date
         End If
 
         If optUIKendimBelirleyecegim.Checked = True Then
@@ -142,6 +142,8 @@ Partial Public Class MMEx
 
         If rsx.EOF = True Then
             tSatislarToplamiUI.Text = "Liste Toplamı .: 0"
+            tKarToplami.Text = "Kâr Toplamı .: 0"
+            ListSatilmamisUrunler()
             Exit Sub
         End If
 
@@ -196,7 +198,8 @@ Partial Public Class MMEx
             cString = cString & "'" & Replace(CStr(DGSatilanUrunler.Rows(bq).Cells(0).Value), "'", "''") & "', "
         Next
 
-        sqlString = "SELECT UrunBarkod, UrunAd FROM Urunler WHERE UrunBarkod NOT IN (" & cString.Substring(0, cString.Length - 2) & ");"
+        ' The closing '' keeps the list valid when nothing was sold, and then every product is listed.
+        sqlString = "SELECT UrunBarkod, UrunAd FROM Urunler WHERE UrunBarkod NOT IN (" & cString & "'');"
 
         rsx = dbT.OpenRecordset(sqlString)
         DGSatilmayanUrunler.RowCount = 0
@@ -337,12 +340,12 @@ Partial Public Class MMEx
         Dim rsx As Recordset
 
         rsx = dbT.OpenRecordset("SELECT UserID FROM Satislar WHERE UserID=" & GetUserID(lUsers.SelectedItem.ToString) & "")
-        If rsx.EOF = True Then
+        If rsx.EOF = True AndAlso IsAdministrator(GetUserID(lUsers.SelectedItem.ToString)) = False Then
             If MsgBox(lUsers.SelectedItem.ToString & " kullanıcısını silmek istiyormusunuz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = vbYes Then
                 dbT.Execute("DELETE FROM Users WHERE Ad='" & Replace(lUsers.SelectedItem.ToString, "'", "''") & "'")
             End If
         Else
-            If IsAdministrator(rsx.Fields("UserID").Value) = False Then
+            If IsAdministrator(GetUserID(lUsers.SelectedItem.ToString)) = False Then
                 TransferUser.UserID = GetUserID(lUsers.SelectedItem.ToString)
                 TransferUser.ShowDialog()
             Else

@@ -52,6 +52,7 @@ Partial Public Class MMMain
         'StoktanDus fonksiyonu ile veritabanındaki kayıtli stok azaltılır.
         Dim rs As Recordset = dbT.OpenRecordset("SELECT UrunSayi FROM Urunler WHERE UrunBarkod='" & Replace(UrunBarkod, "'", "''") & "'")
         'Bu operasyonlardan sonra RS'yi yeniden objelendirmemize gerek yok.
+        If rs.EOF Then Exit Sub
         rs.Edit()
         rs.Fields("UrunSayi").Value -= DusulecekMiktar
         rs.Update()
@@ -287,6 +288,7 @@ Partial Public Class MMMain
     End Sub
 
     Private Sub Menu_Hiddens_ResetAdminPwd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_Hiddens_ResetAdminPwd.Click
+        If IsAdministrator(ActiveUserID) = False Then Exit Sub
         Dim rsB As DAO.Recordset = dbT.OpenRecordset("SELECT Parola FROM Users WHERE ID=1")
         If rsB.EOF = False Then
             rsB.Edit()

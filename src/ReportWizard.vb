@@ -29,6 +29,8 @@ Public Class ReportWizard
         If Me.musteriler1.Checked Then s = 2
         If Me.tarihler1.Checked Then s = s + 4
         If Me.saatler1.Checked Then s = s + 8
+        ' Without a chosen customer, any customer combination goes to case 2, which warns.
+        If Me.musteriler1.Checked AndAlso AktifMusteri(4) = 0 Then s = 2
 
         Select Case s
             Case 0

@@ -31,7 +31,7 @@ Public Class TransferUser
         ' Sales are moved before the user row is deleted, so no sale keeps the removed ID.
         dbT.Execute("UPDATE Satislar SET UserID=" & GetUserID(Me.cKasiyer.Text) & " WHERE UserID=" & UserID & "")
         dbT.Execute("DELETE FROM Users WHERE ID=" & UserID & "")
-        ActiveUserID = GetUserID(Me.cKasiyer.Text)
+        If Val(ActiveUserID) = UserID Then ActiveUserID = GetUserID(Me.cKasiyer.Text)
         CheckLicense()
         Me.Close()
     End Sub

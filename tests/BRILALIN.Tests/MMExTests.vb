@@ -58,6 +58,12 @@ Public Class MMExTests
         Cagir(f, "cSaveMusteri_Click", f, EventArgs.Empty)
         Assert.Equal("Bilgi .: Yeni müşteri başarıyla eklendi.", Alan(f, "tInfo").Text)
         Assert.Equal("(555) 333 44 55", BRILALIN.GetMusTel(CInt(BRILALIN.GetMusID("Can Demir", "(555) 333 44 55"))))
+        ' After a save the panel adds again; it does not edit the first listed customer.
+        Alan(f, "tAdSoyad").Text = "Deniz Ak"
+        f.tTel.Text = "5554445566"
+        Cagir(f, "cSaveMusteri_Click", f, EventArgs.Empty)
+        Assert.Equal("Bilgi .: Yeni müşteri başarıyla eklendi.", Alan(f, "tInfo").Text)
+        Assert.Equal("Ali Veli", BRILALIN.GetMusAdi(1))
         Cagir(f, "cClear_Click", f, EventArgs.Empty)
         Alan(f, "tAdSoyad").Text = "Can Demir"
         f.tTel.Text = "5553334455"
@@ -131,6 +137,10 @@ Public Class MMExTests
         f.cKasiyer.SelectedItem = "Kasiyer"
         Assert.Equal({"2"}, Sutun(f.DGSatislar, 0))
         Assert.Equal("Ayşe Kaya", f.DGSatislar(2, 0).Value)
+        ' Kasiyer sold nothing today: no rows, and the profit total is zero too.
+        f.optBugunkuSatislar.Checked = True
+        Assert.Empty(Sutun(f.DGSatislar, 0))
+        Assert.Equal("Toplam Kâr .: 0", f.tKarToplam.Text)
         f.cKasiyer.SelectedIndex = 0
         f.optBuAykiSatislar.Checked = True
         Assert.Equal({"1"}, Sutun(f.DGSatislar, 0))
@@ -156,6 +166,15 @@ Public Class MMExTests
         Assert.Equal({"2"}, Sutun(f.DGStokHAyrintilari, 3))
         f.cSHKasiyer.SelectedItem = "Kasiyer"
         Assert.Equal({"222"}, Sutun(f.DGStokHareketleri, 1))
+        ' With all cashiers, this month's and a custom range's sales of Süt by two cashiers today are one row.
+        BRILALIN.dbT.Execute("INSERT INTO Satislar (UserID, SatisTarihi, SatisSaati, Kime, AlinanUcret, SatisKari) VALUES (2, '" & Now.Date.ToString("yyyy-MM-dd") & "', '12:00:00', 2, 12.5, 2.5)")
+        BRILALIN.dbT.Execute("INSERT INTO SatUrunler (SatisID, UrunBarkod, UrunMiktar, BirimFiyat, GelisFiyati) VALUES (3, '111', 1, 12.5, 10)")
+        f.cSHKasiyer.SelectedIndex = 0
+        f.optSHBuAyki.Checked = True
+        Assert.Equal(4, f.DGStokHareketleri.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value = "111").Cells(3).Value)
+        f.optSHKendimBelirleyecegim.Checked = True
+        Cagir(f, "ListStokHareketleri")
+        Assert.Equal(4, f.DGStokHareketleri.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value = "111").Cells(3).Value)
     End Sub
 
     <Fact>
@@ -168,6 +187,12 @@ Public Class MMExTests
         f.optUITumu.Checked = True
         Assert.Equal("Liste Toplamı .: 52,5", f.tSatislarToplamiUI.Text)
         Assert.Equal("Kâr Toplamı .: 12,75", f.tKarToplami.Text)
+        ' Kasiyer sold nothing this month: no profit, and every product is unsold.
+        f.optUIBuAyki.Checked = True
+        f.cUIKasiyer.SelectedItem = "Kasiyer"
+        Assert.Empty(Sutun(f.DGSatilanUrunler, 0))
+        Assert.Equal("Kâr Toplamı .: 0", f.tKarToplami.Text)
+        Assert.Equal({"111", "222", "333"}, Sutun(f.DGSatilmayanUrunler, 0).OrderBy(Function(x) x).ToArray())
     End Sub
 
     <Fact>
@@ -178,14 +203,16 @@ Public Class MMExTests
         Dim f As BRILALIN.MMEx = Ac(5)
         Assert.False(f.Panel1.Visible)
         Assert.Equal({"Kasiyer", "Yönetici"}, f.lUsers.Items.Cast(Of Object).Select(Function(x) x.ToString()).ToArray())
+        BRILALIN.dbT.Execute("INSERT INTO Users (Ad, Parola) VALUES ('Kasa', '')")
         Dim t As New BRILALIN.TransferUser
         acik.Add(t)
         t.UserID = 2
         Cagir(t, "TransferUser_Load", t, EventArgs.Empty)
-        Assert.Equal("Yönetici", t.cKasiyer.Text)
+        Assert.Equal("Kasa", t.cKasiyer.Text)
         Cagir(t, "cAktar_Click", t, EventArgs.Empty)
-        Assert.Equal(2L, Deger("SELECT COUNT(*) FROM Satislar WHERE UserID=1"))
+        Assert.Equal(1L, Deger("SELECT COUNT(*) FROM Satislar WHERE UserID=3"))
         Assert.Null(Deger("SELECT ID FROM Users WHERE Ad='Kasiyer'"))
+        ' The administrator stays signed in; only a deleted account's session would move to Kasa.
         Assert.Equal("1", BRILALIN.ActiveUserID.ToString())
     End Sub
 End Class

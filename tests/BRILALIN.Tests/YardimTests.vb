@@ -28,6 +28,13 @@ Public Class YardimTests
         BRILALIN.My.Settings.Key = "ABCDEFGHIJKLMNOP"
         BRILALIN.CheckLicense()
         Assert.Equal("Demo", BRILALIN.WorkingMode)
+        ' The hidden reset of the administrator password does nothing for a cashier.
+        BRILALIN.dbT.Execute("UPDATE Users SET Parola='x' WHERE ID=1")
+        BRILALIN.ActiveUserID = "2"
+        Using m As New BRILALIN.MMMain
+            Cagir(m, "Menu_Hiddens_ResetAdminPwd_Click", m, EventArgs.Empty)
+        End Using
+        Assert.Equal("x", Deger("SELECT Parola FROM Users WHERE ID=1"))
     End Sub
 
     <Fact>
