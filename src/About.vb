@@ -6,8 +6,8 @@ Public Class About
     ''' </summary>
     Private Sub AboutBRILALIN_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'bilgileri verelim
-        lPName.Text = "Özgün Adı: " & Application.ProductName.ToString
-        lVer.Text = "Sürümü: " & Application.ProductVersion.ToString
+        lPName.Text = "Özgün Adı: " & Application.ProductName
+        lVer.Text = "Sürümü: " & Application.ProductVersion
     End Sub
 
     Private Sub llWeb_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles llWeb.LinkClicked

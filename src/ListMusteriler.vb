@@ -61,12 +61,12 @@ Public Class ListMusteriler
             Case 1
                 MMMain.tAdSoyad(MMMain.TabC.SelectedIndex).Text = lMusteriler.FocusedItem.SubItems(0).Text
                 MMMain.tTel(MMMain.TabC.SelectedIndex).Text = lMusteriler.FocusedItem.SubItems(1).Text
-                AktifMusteri(MMMain.TabC.SelectedIndex) = Val(GetMusID(lMusteriler.FocusedItem.SubItems(0).Text, lMusteriler.FocusedItem.SubItems(1).Text))
+                AktifMusteri(MMMain.TabC.SelectedIndex) = GetMusID(lMusteriler.FocusedItem.SubItems(0).Text, lMusteriler.FocusedItem.SubItems(1).Text)
             Case 2
                 ReportWizard.tAdSoyad.Text = lMusteriler.FocusedItem.SubItems(0).Text
-                AktifMusteri(4) = Val(GetMusID(lMusteriler.FocusedItem.SubItems(0).Text, lMusteriler.FocusedItem.SubItems(1).Text))
+                AktifMusteri(4) = GetMusID(lMusteriler.FocusedItem.SubItems(0).Text, lMusteriler.FocusedItem.SubItems(1).Text)
             Case 4
-                GeneralSettings.lHiddenCID.Text = Val(GetMusID(lMusteriler.FocusedItem.SubItems(0).Text, lMusteriler.FocusedItem.SubItems(1).Text))
+                GeneralSettings.lHiddenCID.Text = GetMusID(lMusteriler.FocusedItem.SubItems(0).Text, lMusteriler.FocusedItem.SubItems(1).Text)
         End Select
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()

@@ -85,7 +85,7 @@ Public Class ListUrunler
     End Sub
 
     Private Sub lUrunler_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lUrunler.DoubleClick
-        Dim Count As Integer, Tamam As Boolean = False, rsC As Recordset
+        Dim Count As Integer, Tamam As Boolean = False
         Dim UrunBarkod As String = lUrunler.FocusedItem.SubItems(0).Text
 
         Do Until Tamam = True
@@ -101,8 +101,6 @@ Public Class ListUrunler
                 MsgBox("Geçerli bir ürün sayısı giriniz", MsgBoxStyle.Information)
             End If
         Loop
-
-        rsC = dbT.OpenRecordset("SELECT UrunSayi FROM Urunler WHERE UrunBarkod ='" & Replace(UrunBarkod, "'", "''") & "'")
 
         MMMain.AddNewProductToList(UrunBarkod, Count, True)
         Me.Close()

@@ -119,7 +119,7 @@ Partial Public Class MMEx
             Else
                 SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (Satislar.UserID=" & GetUserID(cSHKasiyer.Text) & " AND CDate(Satislar.SatisTarihi) BETWEEN CDate('" & Now.Date.AddDays(-7) & "') AND CDate('" & Now.Date & "')) ORDER BY Satislar.SatisTarihi DESC"
             End If
-            dtpSHilk.Value = (Now.Date.AddDays(-7))
+            dtpSHilk.Value = Now.Date.AddDays(-7)
             dtpSHson.Value = Now.Date
         End If
         If optSHBuAyki.Checked = True Then
@@ -181,7 +181,7 @@ Partial Public Class MMEx
                 rst.MoveNext()
             Loop
             SHareketlerDataLoading = False
-            tutar = Math.Round((tutar), 2)
+            tutar = Math.Round(tutar, 2)
             tSatislarToplamiSH.Text = "Liste Toplamı .: " & tutar.ToString
             ' After the loop has reached EOF, RecordCount gives the full number of groups; the
             ' direct SelectionChanged call that follows fills the details, because selection

@@ -3,8 +3,6 @@ Partial Public Class MMEx
 
     Private Sub cSaveUrunler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cSaveUrunler.Click
 
-        Dim FormComplete As Boolean = True
-
         ' Val reads leading digits, so "0123" gives 123 and passes, while an empty box, "0" or
         ' "abc" gives 0 and is rejected before any database work.
         If (tBarkod.Text <> Nothing AndAlso Val(tBarkod.Text) <> 0) = False Then
@@ -63,14 +61,13 @@ Partial Public Class MMEx
                 Exit Sub
             End If
 
-        ElseIf rsUrunler.EOF = FormComplete Then
+        ElseIf rsUrunler.EOF = True Then
             rsUrunler.AddNew()
         End If
 
         rsUrunler.Fields("UrunBarkod").Value = tBarkod.Text
-        ' The combo holds category names; GetCatID maps the selected name and Val turns its result
-        ' into the numeric UrunKatID.
-        rsUrunler.Fields("UrunKatID").Value = Val(GetCatID(comKategoriler.SelectedItem.ToString))
+        ' The combo holds category names; GetCatID maps the selected name to the numeric UrunKatID.
+        rsUrunler.Fields("UrunKatID").Value = GetCatID(comKategoriler.SelectedItem.ToString)
         rsUrunler.Fields("UrunAd").Value = tUrunAdi.Text
         ' Quantity and prices are stored from the text that the CDec checks above rewrote.
         rsUrunler.Fields("UrunSayi").Value = tMiktar.Text
@@ -85,7 +82,7 @@ Partial Public Class MMEx
         ListUrunler()
         If rsUrunler.EOF = False Then
             lInfoUrunler.Text = "Bilgi .: Ürün başarıyla güncellendi"
-        ElseIf rsUrunler.EOF = FormComplete Then
+        ElseIf rsUrunler.EOF = True Then
             lInfoUrunler.Text = "Bilgi .: Yeni ürün başarıyla eklendi"
         End If
 

@@ -155,12 +155,12 @@ Partial Public Class MMEx
         Do Until rsx.EOF
 
             DGSatilanUrunler.RowCount += 1
-            DGSatilanUrunler.Item(0, iDataGridView).Value = (rsx.Fields("UrunBarkod").Value).ToString
-            DGSatilanUrunler.Item(1, iDataGridView).Value = (rsx.Fields("UrunAd").Value).ToString
-            DGSatilanUrunler.Item(2, iDataGridView).Value = (rsx.Fields("UrunMiktar").Value)
+            DGSatilanUrunler.Item(0, iDataGridView).Value = rsx.Fields("UrunBarkod").Value.ToString
+            DGSatilanUrunler.Item(1, iDataGridView).Value = rsx.Fields("UrunAd").Value.ToString
+            DGSatilanUrunler.Item(2, iDataGridView).Value = rsx.Fields("UrunMiktar").Value
             DGSatilanUrunler.Item(3, iDataGridView).Value = CDec(rsx.Fields("ToplamFiyat").Value - (rsx.Fields("GelisFiyati").Value * rsx.Fields("UrunMiktar").Value))
-            DGSatilanUrunler.Item(4, iDataGridView).Value = (rsx.Fields("ToplamFiyat").Value)
-            DGSatilanUrunler.Item(5, iDataGridView).Value = (rsx.Fields("GelisFiyati").Value)
+            DGSatilanUrunler.Item(4, iDataGridView).Value = rsx.Fields("ToplamFiyat").Value
+            DGSatilanUrunler.Item(5, iDataGridView).Value = rsx.Fields("GelisFiyati").Value
             cToplamı += rsx.Fields("ToplamFiyat").Value
             cKazanc += CDec(rsx.Fields("ToplamFiyat").Value - (rsx.Fields("GelisFiyati").Value * rsx.Fields("UrunMiktar").Value))
             iDataGridView += 1
@@ -212,8 +212,8 @@ Partial Public Class MMEx
 
         Do Until rsx.EOF
             DGSatilmayanUrunler.RowCount += 1
-            DGSatilmayanUrunler.Item(0, iDataGridView).Value = (rsx.Fields("UrunBarkod").Value).ToString
-            DGSatilmayanUrunler.Item(1, iDataGridView).Value = (rsx.Fields("UrunAd").Value).ToString
+            DGSatilmayanUrunler.Item(0, iDataGridView).Value = rsx.Fields("UrunBarkod").Value.ToString
+            DGSatilmayanUrunler.Item(1, iDataGridView).Value = rsx.Fields("UrunAd").Value.ToString
             DGSatilmayanUrunler.Item(2, iDataGridView).Value = 0
             DGSatilmayanUrunler.Item(3, iDataGridView).Value = 0
             iDataGridView += 1
@@ -244,7 +244,7 @@ Partial Public Class MMEx
         rsx = dbT.OpenRecordset("SELECT Ad FROM Users ORDER BY Ad")
 
         Do Until rsx.EOF
-            lUsers.Items.Add((rsx.Fields("Ad").Value))
+            lUsers.Items.Add(rsx.Fields("Ad").Value)
             rsx.MoveNext()
         Loop
 

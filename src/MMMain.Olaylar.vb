@@ -10,7 +10,7 @@ Partial Public Class MMMain
             lSepet(TabC.SelectedIndex).Items.Item(i).Selected = False
         Next
         For i As Integer = 0 To lSepet(TabC.SelectedIndex).Items.Count - 1
-            If lSepet(TabC.SelectedIndex).Items.Item(i).SubItems(0).Text = UrunBarkod.ToString Then
+            If lSepet(TabC.SelectedIndex).Items.Item(i).SubItems(0).Text = UrunBarkod Then
                 UrunOnceki = lSepet(TabC.SelectedIndex).Items.Item(i).SubItems(2).Text
                 lSepet(TabC.SelectedIndex).Items.Item(i).Selected = True
                 For Each lvr As ListViewItem In lSepet(TabC.SelectedIndex).SelectedItems()
@@ -87,7 +87,6 @@ Partial Public Class MMMain
     End Sub
     Private Sub cUrunCikart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cUrunCikart1.Click, cUrunCikart2.Click, cUrunCikart3.Click, cUrunCikart4.Click, Menu_Kisayollar_SeciliUrunuCikart.Click
         If lSepet(TabC.SelectedIndex).Enabled = False Then Exit Sub
-        Dim ds As New DataSet
         For Each lvr As ListViewItem In lSepet(TabC.SelectedIndex).SelectedItems()
             lvr.Remove()
         Next
@@ -131,9 +130,9 @@ Partial Public Class MMMain
             Next
             rs.AddNew()
             rs.Fields("UserID").Value = ActiveUserID
-            rs.Fields("SatisTarihi").Value = CDate(Now()).Date
+            rs.Fields("SatisTarihi").Value = Now.Date
             rs.Fields("SatisSaati").Value = gimmeTheTime()
-            rs.Fields("Kime").Value = Val(AktifMusteri(TabC.SelectedIndex))
+            rs.Fields("Kime").Value = AktifMusteri(TabC.SelectedIndex)
             rs.Fields("AlinanUcret").Value = CDbl(tGenelToplam(TabC.SelectedIndex).Text)
             rs.Fields("SatisKari").Value = satisKari
             rs.Update()
@@ -143,7 +142,7 @@ Partial Public Class MMMain
             Dim rs2 As Recordset = dbT.OpenRecordset("SELECT * FROM SatUrunler WHERE SatisID = 0")
             For i As Integer = 0 To lSepet(TabC.SelectedIndex).Items.Count - 1
                 rs2.AddNew()
-                rs2.Fields("SatisID").Value = Val(EnSonSatis)
+                rs2.Fields("SatisID").Value = EnSonSatis
                 rs2.Fields("UrunBarkod").Value = lSepet(TabC.SelectedIndex).Items(i).SubItems(0).Text
                 rs2.Fields("UrunMiktar").Value = Val(lSepet(TabC.SelectedIndex).Items(i).SubItems(2).Text)
                 rs2.Fields("BirimFiyat").Value = lSepet(TabC.SelectedIndex).Items(i).SubItems(3).Text

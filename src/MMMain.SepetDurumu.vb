@@ -109,8 +109,8 @@ Partial Public Class MMMain
                     ' Name and phone are looked up by customer id on every call. The tab caption
                     ' is then copied from the name box, so an active tab is titled with the
                     ' customer's name.
-                    tAdSoyad(i).Text = GetMusAdi(CType(AktifMusteri(i), Integer))
-                    tTel(i).Text = GetMusTel(CType(AktifMusteri(i), Integer))
+                    tAdSoyad(i).Text = GetMusAdi(AktifMusteri(i))
+                    tTel(i).Text = GetMusTel(AktifMusteri(i))
                     TabC.TabPages(i).Text = tAdSoyad(i).Text
                     tBarkod(i).Enabled = True
                     tBarkod(i).Focus()
@@ -142,8 +142,8 @@ Partial Public Class MMMain
             ' SelectedIndex is used directly as the index into AktifMusteri and every control
             ' array, so it must lie in 0 to 3.
             If AktifMusteri(TabC.SelectedIndex) <> 0 Then
-                tAdSoyad(TabC.SelectedIndex).Text = GetMusAdi(CType(AktifMusteri(TabC.SelectedIndex), Integer))
-                tTel(TabC.SelectedIndex).Text = GetMusTel(CType(AktifMusteri(TabC.SelectedIndex), Integer))
+                tAdSoyad(TabC.SelectedIndex).Text = GetMusAdi(AktifMusteri(TabC.SelectedIndex))
+                tTel(TabC.SelectedIndex).Text = GetMusTel(AktifMusteri(TabC.SelectedIndex))
                 TabC.TabPages(TabC.SelectedIndex).Text = tAdSoyad(TabC.SelectedIndex).Text
                 tBarkod(TabC.SelectedIndex).Enabled = True
                 tBarkod(TabC.SelectedIndex).Focus()
