@@ -4,7 +4,7 @@ Public Class About
     ''' Overwrites the designer's placeholder captions at load, reading the name and version from
     ''' the running application's assembly attributes.
     ''' </summary>
-    Private Sub AboutBRILALIN_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub About_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'bilgileri verelim
         lPName.Text = "Özgün Adı: " & Application.ProductName
         lVer.Text = "Sürümü: " & Application.ProductVersion

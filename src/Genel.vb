@@ -86,7 +86,7 @@ Module Genel
     End Function
 
     ''' <summary>The 1-based place of the comma in the text, 0 when there is none.</summary>
-    Public Function ChechComma(ByVal Metin As String, ByVal Tus As Char) As Byte
+    Public Function CheckComma(ByVal Metin As String, ByVal Tus As Char) As Byte
         Return InStr(Metin, ",")
     End Function
 

@@ -1,17 +1,17 @@
 ''' <summary>
 ''' Lists customers whose name contains the search text, showing each one's name and phone. On Enter
 ''' or a double-click, it hands the focused row to the screen selected by Gonderen and closes with
-''' OK. Loading the form and every edit of the search box both rerun Listx, so the list always
+''' OK. Loading the form and every edit of the search box both rerun Listele, so the list always
 ''' reflects the current text. Enter in the search box focuses the first row and reuses the
 ''' double-click handler.
 ''' </summary>
 Public Class ListMusteriler
 
-    Private Sub MusterilerList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Listx()
+    Private Sub ListMusteriler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Listele()
     End Sub
 
-    Private Sub Listx()
+    Private Sub Listele()
         Dim liste As ListViewItem
         ' The search text goes in as a DAO parameter wrapped in * wildcards. An empty box
         ' therefore matches every name, and "AL" matches any name containing AL.
@@ -33,7 +33,7 @@ Public Class ListMusteriler
     End Sub
 
     Private Sub tAdSoyad_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tAdSoyad.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If Not lMusteriler.Items.Count = 0 Then
                 ' Because the list sorts ascending, item 0 is the alphabetically first match.
                 ' Focusing it makes it the FocusedItem that the double-click handler reads.
@@ -44,11 +44,11 @@ Public Class ListMusteriler
     End Sub
     Private Sub tAdSoyad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tAdSoyad.TextChanged
         SQLDeInject(tAdSoyad.Text)
-        Listx()
+        Listele()
     End Sub
 
     Private Sub lMusteriler_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lMusteriler.KeyPress
-        If Asc(e.KeyChar) = 13 AndAlso lMusteriler.FocusedItem IsNot Nothing Then
+        If Asc(e.KeyChar) = Keys.Enter AndAlso lMusteriler.FocusedItem IsNot Nothing Then
             lMusteriler_MouseDoubleClick("Kısayol Menüsü", Nothing)
         End If
     End Sub

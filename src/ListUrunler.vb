@@ -2,8 +2,8 @@ Imports DAO
 
 ''' <summary>
 ''' Shows products from Urunler in a dialog and passes the chosen barcode, with a typed quantity, to
-''' MMMain.AddNewProductToList. Load fills the category combo and calls Listx. Every change to the
-''' search text or the category calls Listx again, and Listx rebuilds the whole list. Enter in the
+''' MMMain.AddNewProductToList. Load fills the category combo and calls Listele. Every change to the
+''' search text or the category calls Listele again, and Listele rebuilds the whole list. Enter in the
 ''' search box picks the top row, and Enter or a double-click in the list picks the focused row. All
 ''' of these go through lUrunler_DoubleClick, which closes the form once a quantity is given.
 ''' </summary>
@@ -17,7 +17,7 @@ Public Class ListUrunler
     Private Sub ListUrunler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rs = dbT.OpenRecordset("SELECT Adi FROM UKategoriler")
         comKategoriler.Items.Clear()
-        ' The blank item at index 0 means no category filter, and Listx treats index 0 or -1 that
+        ' The blank item at index 0 means no category filter, and Listele treats index 0 or -1 that
         ' way.
         comKategoriler.Items.Add("")
         Do While Not rs.EOF
@@ -25,7 +25,7 @@ Public Class ListUrunler
             rs.MoveNext()
         Loop
 
-        Listx()
+        Listele()
     End Sub
 
     Private Sub tArama_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tArama.KeyPress
@@ -41,10 +41,10 @@ Public Class ListUrunler
 
     Private Sub tArama_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tArama.TextChanged
         SQLDeInject(tArama.Text)
-        Listx()
+        Listele()
     End Sub
 
-    Private Sub Listx(Optional ByVal SQL As String = Nothing)
+    Private Sub Listele(Optional ByVal SQL As String = Nothing)
         Dim rs As Recordset
         ' An empty box equals Nothing in VB string comparison, so with no category this shows the
         ' 25 barcodes with the largest summed UrunMiktar in SatUrunler.
@@ -114,7 +114,7 @@ Public Class ListUrunler
 
     Private Sub comKategoriler_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles comKategoriler.SelectedIndexChanged
         ' Choosing the blank entry with an empty search box returns the list to the top-25 view.
-        Listx()
+        Listele()
     End Sub
 
 End Class

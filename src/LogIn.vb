@@ -7,7 +7,7 @@ Public Class LogIn
         Dispose()
     End Sub
 
-    Private Sub LogMeIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LogIn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ConnectDB()
         Dim RS As DAO.Recordset
 

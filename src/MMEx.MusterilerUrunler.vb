@@ -374,12 +374,12 @@ Partial Public Class MMEx
 
     ''' <summary>
     ''' Filters keys for the cost price box, allowing at most one comma and capping the length
-    ''' relative to the value ChechComma returns.
+    ''' relative to the value CheckComma returns.
     ''' </summary>
     Private Sub tGelisFiyati_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tGelisFiyati.KeyPress
         e.KeyChar = CheckIfMoney(e.KeyChar)
 
-        Dim CommaIn As Byte = ChechComma(tGelisFiyati.Text, e.KeyChar)
+        Dim CommaIn As Byte = CheckComma(tGelisFiyati.Text, e.KeyChar)
         ' Backspace is checked first so it always gets through, even when the comma limits below
         ' would refuse other keys.
         If e.KeyChar = ChrW(Keys.Back) Then
@@ -406,7 +406,7 @@ Partial Public Class MMEx
     Private Sub tBirimFiyat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tBirimFiyat.KeyPress
         e.KeyChar = CheckIfMoney(e.KeyChar)
 
-        Dim CommaIn As Byte = ChechComma(tBirimFiyat.Text, e.KeyChar)
+        Dim CommaIn As Byte = CheckComma(tBirimFiyat.Text, e.KeyChar)
         If e.KeyChar = ChrW(Keys.Back) Then
             e.KeyChar = ChrW(Keys.Back)
             Exit Sub

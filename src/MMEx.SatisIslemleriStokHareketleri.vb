@@ -86,7 +86,7 @@ Partial Public Class MMEx
         ' Only the tab at index 3 is refreshed, so changes made while another tab is showing do
         ' not query.
         If TabEx.SelectedIndex <> 3 Then Exit Sub
-        Dim dNet As Boolean = False
+        Dim EditorActive As Boolean = False
         ' Used as is when no period option is checked: all dates, all cashiers.
         Dim SQL As String = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd ORDER BY Satislar.SatisTarihi DESC"
         If optSHTumu.Checked = True Then
@@ -133,10 +133,10 @@ Partial Public Class MMEx
             dtpSHilk.Value = Now.Date.AddDays(-(Now.Date.Day) + 1)
             dtpSHson.Value = Now.Date
         End If
-        ' Custom mode reads the pickers' Text directly into the query, and dNet marks that the
+        ' Custom mode reads the pickers' Text directly into the query, and EditorActive marks that the
         ' pickers and filter button must be usable.
         If optSHKendimBelirleyecegim.Checked = True Then
-            dNet = True
+            EditorActive = True
             SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd HAVING (CDate(Satislar.SatisTarihi) BETWEEN CDate('" & dtpSHilk.Text & "') AND CDate('" & dtpSHson.Text & "')) ORDER BY Satislar.SatisTarihi DESC"
             If cSHKasiyer.SelectedIndex <> 0 Then
                 SQL = "SELECT Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS ToplaUrunMiktar, Sum([UrunMiktar]*[BirimFiyat]) AS Deyim1 FROM (Satislar INNER JOIN SatUrunler ON Satislar.SatisID = SatUrunler.SatisID) INNER JOIN (Urunler INNER JOIN UKategoriler ON Urunler.UrunKatID = UKategoriler.KatID) ON SatUrunler.UrunBarkod = Urunler.UrunBarkod GROUP BY Satislar.SatisTarihi, Urunler.UrunBarkod, Urunler.UrunAd, Satislar.UserID HAVING (Satislar.UserID=" & GetUserID(cSHKasiyer.Text) & " AND CDate(Satislar.SatisTarihi) BETWEEN CDate('" & dtpSHilk.Text & "') AND CDate('" & dtpSHson.Text & "')) ORDER BY Satislar.SatisTarihi DESC"
@@ -144,9 +144,9 @@ Partial Public Class MMEx
         End If
         ' The pickers and filter button are enabled only in custom mode, so preset ranges cannot
         ' be edited by hand.
-        dtpSHilk.Enabled = dNet
-        dtpSHson.Enabled = dNet
-        cSHSatislarFiltre.Enabled = dNet
+        dtpSHilk.Enabled = EditorActive
+        dtpSHson.Enabled = EditorActive
+        cSHSatislarFiltre.Enabled = EditorActive
         ' Both radio buttons of a switch raise CheckedChanged, and the filter button can be
         ' clicked repeatedly; an unchanged statement returns here without reloading.
         If ExSHSQL = SQL Then

@@ -276,10 +276,10 @@ Partial Public Class MMEx
             tKarToplam.Text = "Toplam Kâr .: 0"
         Else
             Dim i As Integer = 0
-            ' ListTotal sums AlinanUcret and ListKDV sums SatisKari, which is shown as total
+            ' ListTotal sums AlinanUcret and ListKar sums SatisKari, which is shown as total
             ' profit.
             Dim ListTotal As Double
-            Dim ListKDV As Double
+            Dim ListKar As Double
             Do Until rsSatislar.EOF
                 With DGSatislar
                     .RowCount = .RowCount + 1
@@ -289,7 +289,7 @@ Partial Public Class MMEx
                     DGSatislar.Item(3, i).Value = rsSatislar.Fields("SatisKari").Value
                     DGSatislar.Item(4, i).Value = rsSatislar.Fields("AlinanUcret").Value
                     ListTotal += rsSatislar.Fields("AlinanUcret").Value
-                    ListKDV += rsSatislar.Fields("SatisKari").Value
+                    ListKar += rsSatislar.Fields("SatisKari").Value
                     i += 1
                     rsSatislar.MoveNext()
                 End With
@@ -300,9 +300,9 @@ Partial Public Class MMEx
             ' Rounding after summing hides Double drift, so 0.1 + 0.2 shows as 0.3 rather than
             ' 0.30000000000000004.
             ListTotal = Math.Round(ListTotal, 2)
-            ListKDV = Math.Round(ListKDV, 2)
+            ListKar = Math.Round(ListKar, 2)
 
-            tKarToplam.Text = "Toplam Kâr .: " & ListKDV.ToString
+            tKarToplam.Text = "Toplam Kâr .: " & ListKar.ToString
             tGenelToplam.Text = "Liste Toplamı .: " & ListTotal.ToString
             ' After the loop has walked to EOF, DAO's RecordCount counts every fetched row.
             tInfoSatislar.Text = "Bilgi .: " & rsSatislar.RecordCount & " uygun kayıt bulundu."

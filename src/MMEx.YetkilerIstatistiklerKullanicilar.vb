@@ -72,12 +72,12 @@ Partial Public Class MMEx
         Dim rsx As Recordset
 
         Dim sqlString As String
-        Dim Changed As Boolean
+        Dim EditorActive As Boolean
         Dim iDataGridView As Integer
         Dim cToplamı As Double
         Dim cKazanc As Double
 
-        Changed = False
+        EditorActive = False
 
         sqlString = "SELECT Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS UrunMiktar, Sum(SatUrunler.UrunMiktar*SatUrunler.BirimFiyat) AS ToplamFiyat, SatUrunler.GelisFiyati FROM Urunler INNER JOIN SatUrunler ON Urunler.UrunBarkod = SatUrunler.UrunBarkod GROUP BY Urunler.UrunBarkod, Urunler.UrunAd, SatUrunler.GelisFiyati"
 
@@ -122,7 +122,7 @@ Partial Public Class MMEx
         End If
 
         If optUIKendimBelirleyecegim.Checked = True Then
-            Changed = True
+            EditorActive = True
             If cUIKasiyer.SelectedIndex = 0 Then
                 sqlString = "SELECT Urunler.UrunBarkod, Urunler.UrunAd, Sum(SatUrunler.UrunMiktar) AS UrunMiktar, Sum(SatUrunler.UrunMiktar*SatUrunler.BirimFiyat) AS ToplamFiyat, SatUrunler.GelisFiyati FROM Urunler INNER JOIN SatUrunler ON Urunler.UrunBarkod = SatUrunler.UrunBarkod WHERE SatUrunler.SatisID IN (SELECT SatisID FROM Satislar WHERE (CDate(SatisTarihi) BETWEEN CDate('" & dtpUIilk.Text & "') AND CDate('" & dtpUIson.Text & "'))) GROUP BY Urunler.UrunBarkod, Urunler.UrunAd, SatUrunler.GelisFiyati"
             Else
@@ -130,9 +130,9 @@ Partial Public Class MMEx
             End If
         End If
 
-        dtpUIilk.Enabled = Changed
-        dtpUIson.Enabled = Changed
-        cUISatislarFiltre.Enabled = Changed
+        dtpUIilk.Enabled = EditorActive
+        dtpUIson.Enabled = EditorActive
+        cUISatislarFiltre.Enabled = EditorActive
 
         If ExUISQL = sqlString Then Exit Sub
         ExUISQL = sqlString
@@ -182,24 +182,24 @@ Partial Public Class MMEx
         Dim rsx As Recordset
         Dim sqlString As String
 
-        Dim cString As String
+        Dim SatilanBarkodlar As String
 
-        Dim bq As Integer
+        Dim i As Integer
 
         Dim iDataGridView As Integer
 
         If FormIsLoading = True Then Exit Sub
         If TabEx.SelectedIndex <> 4 Then Exit Sub
 
-        cString = ""
+        SatilanBarkodlar = ""
         sqlString = ""
 
-        For bq = 0 To DGSatilanUrunler.RowCount - 1
-            cString = cString & "'" & Replace(CStr(DGSatilanUrunler.Rows(bq).Cells(0).Value), "'", "''") & "', "
+        For i = 0 To DGSatilanUrunler.RowCount - 1
+            SatilanBarkodlar = SatilanBarkodlar & "'" & Replace(CStr(DGSatilanUrunler.Rows(i).Cells(0).Value), "'", "''") & "', "
         Next
 
         ' The closing '' keeps the list valid when nothing was sold, and then every product is listed.
-        sqlString = "SELECT UrunBarkod, UrunAd FROM Urunler WHERE UrunBarkod NOT IN (" & cString & "'');"
+        sqlString = "SELECT UrunBarkod, UrunAd FROM Urunler WHERE UrunBarkod NOT IN (" & SatilanBarkodlar & "'');"
 
         rsx = dbT.OpenRecordset(sqlString)
         DGSatilmayanUrunler.RowCount = 0
@@ -260,7 +260,6 @@ Partial Public Class MMEx
 
         Dim rsx As Recordset
         Dim rsxx As Recordset
-        Dim rsxxx As Recordset
 
 
         If IsAdministrator(GetUserID(lUsers.SelectedItem.ToString)) = True Then
@@ -291,10 +290,10 @@ Partial Public Class MMEx
             End If
         Else
             If tUserName.Text = lUsers.SelectedItem.ToString Then
-                rsxxx = dbT.OpenRecordset("SELECT * FROM Users WHERE Ad='" & Replace(lUsers.SelectedItem.ToString, "'", "''") & "'")
-                rsxxx.Edit()
-                rsxxx.Fields("Parola").Value = Md5x(tPwd.Text)
-                rsxxx.Update()
+                rsxx = dbT.OpenRecordset("SELECT * FROM Users WHERE Ad='" & Replace(lUsers.SelectedItem.ToString, "'", "''") & "'")
+                rsxx.Edit()
+                rsxx.Fields("Parola").Value = Md5x(tPwd.Text)
+                rsxx.Update()
                 MsgBox(tUserName.Text & " kullanıcısının parolası değiştirildi.", MsgBoxStyle.Information)
             Else
                 rsx = dbT.OpenRecordset("SELECT * FROM Users WHERE Ad='" & Replace(tUserName.Text, "'", "''") & "'")

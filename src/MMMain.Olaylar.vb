@@ -236,7 +236,7 @@ Partial Public Class MMMain
         End If
         tBarkod(TabC.SelectedIndex).Focus()
     End Sub
-    Private Sub MMMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MMMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         dbT.Close()
         If My.Settings.AutoBackup = True Then
             Dim BackupAndClose As New Backup

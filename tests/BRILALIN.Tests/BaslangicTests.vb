@@ -8,7 +8,7 @@ Public Class BaslangicTests
                 BRILALIN.dbT.Close()
                 BRILALIN.ActiveUserID = Nothing
                 Using f As New BRILALIN.LogIn
-                    Cagir(f, "LogMeIn_Load", f, EventArgs.Empty)
+                    Cagir(f, "LogIn_Load", f, EventArgs.Empty)
                     Assert.Equal("Yönetici", f.tUserName.Text)
                     f.tPassword.Text = "mspadmin"
                     Cagir(f, "cEnter_Click", f, EventArgs.Empty)
@@ -27,7 +27,7 @@ Public Class BaslangicTests
         Assert.Equal(ChrW(0), BRILALIN.CheckIfNumeric(","c))
         Assert.Equal(","c, BRILALIN.CheckIfMoney(","c))
         Assert.Equal(ChrW(0), BRILALIN.CheckIfMoney("x"c))
-        Assert.Equal(3, BRILALIN.ChechComma("12,5", "1"c))
-        Assert.Equal(0, BRILALIN.ChechComma("125", "1"c))
+        Assert.Equal(3, BRILALIN.CheckComma("12,5", "1"c))
+        Assert.Equal(0, BRILALIN.CheckComma("125", "1"c))
     End Sub
 End Class

@@ -29,7 +29,7 @@ Public Class SepetTests
     Private Sub MusteriSec(ByVal arama As String)
         BRILALIN.Gonderen = 1
         Dim l As New BRILALIN.ListMusteriler
-        Cagir(l, "MusterilerList_Load", l, EventArgs.Empty)
+        Cagir(l, "ListMusteriler_Load", l, EventArgs.Empty)
         Alan(l, "tAdSoyad").Text = arama
         Cagir(l, "tAdSoyad_KeyPress", l, New KeyPressEventArgs(ChrW(13)))
         main.AreaControl(False)

@@ -41,7 +41,7 @@ Public Class YardimTests
     Public Sub GeneralSettings_ChooseSaveAndClearTheDefaultCustomer()
         BRILALIN.Gonderen = 4
         Dim l As New BRILALIN.ListMusteriler
-        Cagir(l, "MusterilerList_Load", l, EventArgs.Empty)
+        Cagir(l, "ListMusteriler_Load", l, EventArgs.Empty)
         Alan(l, "tAdSoyad").Text = "AYŞE"
         Cagir(l, "tAdSoyad_KeyPress", l, New KeyPressEventArgs(ChrW(13)))
         Dim g As BRILALIN.GeneralSettings = BRILALIN.My.MyProject.Forms.GeneralSettings
@@ -91,7 +91,7 @@ Public Class YardimTests
     <Fact>
     Public Sub About_ShowsTheNameAndVersion()
         Using f As New BRILALIN.About
-            Cagir(f, "AboutBRILALIN_Load", f, EventArgs.Empty)
+            Cagir(f, "About_Load", f, EventArgs.Empty)
             Assert.Equal("Özgün Adı: Market Satış Programı", f.lPName.Text)
             Assert.Equal("Sürümü: 1.0.0", f.lVer.Text)
         End Using
