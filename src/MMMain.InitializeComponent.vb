@@ -26,7 +26,7 @@ Partial Public Class MMMain
         Me.chMiktar1 = New System.Windows.Forms.ColumnHeader
         Me.chBirimFiyat1 = New System.Windows.Forms.ColumnHeader
         Me.chToplam1 = New System.Windows.Forms.ColumnHeader
-        Me.shGelisFiyati1 = New System.Windows.Forms.ColumnHeader
+        Me.chGelisFiyati1 = New System.Windows.Forms.ColumnHeader
         Me.cUrunEkle1 = New System.Windows.Forms.Button
         Me.Label1 = New System.Windows.Forms.Label
         Me.cMusteriSec1 = New System.Windows.Forms.Button
@@ -363,7 +363,7 @@ Partial Public Class MMMain
         Me.lSepet1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.lSepet1.BackColor = System.Drawing.SystemColors.Window
-        Me.lSepet1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.chBarkod1, Me.chUrunIsmi1, Me.chMiktar1, Me.chBirimFiyat1, Me.chToplam1, Me.shGelisFiyati1})
+        Me.lSepet1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.chBarkod1, Me.chUrunIsmi1, Me.chMiktar1, Me.chBirimFiyat1, Me.chToplam1, Me.chGelisFiyati1})
         Me.lSepet1.Enabled = False
         Me.lSepet1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.lSepet1.FullRowSelect = True
@@ -403,10 +403,10 @@ Partial Public Class MMMain
         Me.chToplam1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.chToplam1.Width = 80
         '
-        'shGelisFiyati1
+        'chGelisFiyati1
         '
-        Me.shGelisFiyati1.Text = "Geliş Fiyatı"
-        Me.shGelisFiyati1.Width = 0
+        Me.chGelisFiyati1.Text = "Geliş Fiyatı"
+        Me.chGelisFiyati1.Width = 0
         '
         'cUrunEkle1
         '
